@@ -1,0 +1,8 @@
+Partial Public Class VB学习助手
+    Inherits System.Windows.Forms.Form
+
+#Region " Windows 窗体设计器生成的代码 "
+
+#End Region
+
+End Class
