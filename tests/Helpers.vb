@@ -22,6 +22,31 @@ Module Helpers
         Return target.GetType().GetField(name, Hidden).GetValue(target)
     End Function
 
+    ''' <summary>Runs an action that may open modal windows, as a user would meet them: each one is
+    ''' recorded (a message box by its text, another window by its title) and answered, by default
+    ''' by closing it.</summary>
+    Function Dismissing(ByVal action As Action, Optional ByVal answer As Action(Of Form) = Nothing) As List(Of String)
+        Dim seen As New List(Of String)
+        Dim closer As New Timer With {.Interval = 50}
+        AddHandler closer.Tick, Sub()
+                                    For Each open As Form In Application.OpenForms
+                                        If open.Modal AndAlso open.Visible Then
+                                            Dim text As FieldInfo = open.GetType().GetField("msgbox_text", Hidden)
+                                            seen.Add(If(text Is Nothing, open.Text, CStr(text.GetValue(open))))
+                                            If answer Is Nothing Or text IsNot Nothing Then open.Close() Else answer(open)
+                                            Exit For
+                                        End If
+                                    Next
+                                End Sub
+        closer.Start()
+        Try
+            action()
+        Finally
+            closer.Dispose()
+        End Try
+        Return seen
+    End Function
+
     ''' <summary>Fills an image list with images told apart by their red value (index * 20), since
     ''' the shipped art is blank.</summary>
     Sub Mark(ByVal list As ImageList)
