@@ -281,8 +281,8 @@ Partial Public Class VB学习助手
         ' The list stays hidden while it fills and is shown again at the end.
         Lv2.Visible = False
         While Not rs.EOF
-            Lv2.Items.Add(rs.Fields("函数").Value)
-            Lv2.Items(a1).SubItems.Add(rs.Fields("作用").Value)
+            ' The visible list sorts each new item into place, so 作用 goes onto the item Add returns.
+            Lv2.Items.Add(rs.Fields("函数").Value).SubItems.Add(rs.Fields("作用").Value)
             a1 = a1 + 1
             rs.MoveNext()
         End While
