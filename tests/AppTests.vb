@@ -196,6 +196,17 @@ Public Class AppTests
         main.Close()
     End Sub
 
+    ' J10: 帮助 hands .\帮助.chm to the shell, which cannot open it here: the file is where the code
+    ' looks, and holds the start page and 注册.htm, the page 注册说明 opens.
+    <Fact>
+    Public Sub HelpFileIsWhereTheToolbarLooks()
+        Environment.CurrentDirectory = AppDomain.CurrentDomain.BaseDirectory
+        Dim help As String = Text.Encoding.UTF8.GetString(IO.File.ReadAllBytes(".\帮助.chm"))
+        Assert.StartsWith("ITSF", help)
+        Assert.Contains("/index.htm", help)
+        Assert.Contains("/注册.htm", help)
+    End Sub
+
     ' J11: the 注册 dialog shows the machine code, refuses an empty user name and a wrong product
     ' serial and stores nothing; 关闭 closes only after the countdown.
     <Fact>
