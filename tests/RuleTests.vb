@@ -56,7 +56,8 @@ Public Class RuleTests
     End Sub
 
     ' The index box selects the first function at or after the typed text, whatever its case; an
-    ' empty box selects the first; Up at the first and Down at the last keep the selection.
+    ' empty box selects the first; text past the last function, Up at the first and Down at the
+    ' last keep the selection.
     <Fact>
     Public Sub IndexJumpAndMoves()
         Dim main = AppTests.Started()
@@ -72,6 +73,9 @@ Public Class RuleTests
         main.WindowsXP_文本框2.文本框内容 = "h"
         Assert.Equal("SendMessage", main.lv.SelectedItems(0).Text)
         main.WindowsXP_文本框2.文本框内容 = "Getz"
+        Assert.Equal("SendMessage", main.lv.SelectedItems(0).Text)
+        ' Past the last function the selection stays.
+        main.WindowsXP_文本框2.文本框内容 = "t"
         Assert.Equal("SendMessage", main.lv.SelectedItems(0).Text)
         main.WindowsXP_文本框2.文本框内容 = "sleep"
         Raise(keys, "OnKeyDown", New KeyEventArgs(Windows.Forms.Keys.Down))

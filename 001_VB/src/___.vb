@@ -213,8 +213,9 @@ Partial Public Class VB学习助手
                 Exit For
             End If
         Next
-        ' If no item sorts below the input, the loop ends with a = -1 and index 0 is selected.
-        If lv.Items.Count > 0 Then
+        ' If no item sorts below the input, the loop ends with a = -1 and index 0 is selected. If
+        ' every item sorts below it, a + 1 is past the end and the selection stays.
+        If a + 1 < lv.Items.Count Then
             lv.Items(a + 1).Selected = True
             lv.EnsureVisible(lv.Items.Count - 1) : lv.EnsureVisible(a + 1)
             lv_Click(lv, Nothing)
