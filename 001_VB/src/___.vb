@@ -272,19 +272,16 @@ Partial Public Class VB学习助手
                     rs.Filter = "其它 like '" & 查找内容 & "'"
                 End If
         End Select
-        Dim a1 As Integer
         On Error Resume Next
         Lv2.Items.Clear()
         ' With no matching records MoveFirst raises an error, which is skipped, and the list stays
         ' empty.
         rs.MoveFirst()
-        a1 = 0
         ' The list stays hidden while it fills and is shown again at the end.
         Lv2.Visible = False
         While Not rs.EOF
             ' The visible list sorts each new item into place, so 作用 goes onto the item Add returns.
             Lv2.Items.Add(rs.Fields("函数").Value).SubItems.Add(rs.Fields("作用").Value)
-            a1 = a1 + 1
             rs.MoveNext()
         End While
         Lv2.Visible = True
