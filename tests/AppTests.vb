@@ -60,6 +60,13 @@ Public Class AppTests
                       "SendMessage 把一条消息发给指定的窗口，等它处理完才返回", "Sleep 让当前线程暂停指定的毫秒数"}, functions)
         Assert.Equal(13, main.p3.Nodes.Count)
         Assert.Equal(5, main.L1.Items.Count)
+        ' The title is drawn on each tick without holding on to an X picture each time.
+        Dim pictures As Integer = XPictures()
+        For tick As Integer = 1 To 100
+            Raise(main, "标题栏_Tick", main.标题栏, EventArgs.Empty)
+        Next
+        Application.DoEvents()
+        Assert.InRange(XPictures() - pictures, -100, 10)
         main.Close()
     End Sub
 

@@ -59,6 +59,16 @@ Module Helpers
         Next
     End Sub
 
+    ''' <summary>The X Render pictures that the display's clients hold, as xrestop counts them.</summary>
+    Function XPictures() As Integer
+        Dim info As New ProcessStartInfo("xrestop", "-b -m 1") With {.UseShellExecute = False, .RedirectStandardOutput = True}
+        Dim count As Integer = 0
+        For Each line As String In Process.Start(info).StandardOutput.ReadToEnd().Split(ChrW(10))
+            If line.Trim().StartsWith("pictures") Then count += CInt(line.Split(":"c)(1))
+        Next
+        Return count
+    End Function
+
     Function IndexOf(ByVal image As Image) As Integer
         Return CType(image, Bitmap).GetPixel(1, 1).R \ 20
     End Function

@@ -18,6 +18,7 @@ Partial Public Class VB学习助手
     Friend WithEvents L1 As System.Windows.Forms.ListBox
     Public Sub pda2()
         Dim a As Integer
+        If rs.State = 1 Then rs.Close()
         rs = New ADODB.Recordset
         ' This one recordset is shared by every handler. Each later Filter replaces this one and
         ' moves the cursor to the first matching record, so each loop below needs no MoveFirst.

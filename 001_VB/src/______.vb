@@ -115,6 +115,8 @@ Partial Public Class VB学习助手
         Dim g As Graphics = 上.CreateGraphics
         Dim B As New Drawing.SolidBrush(Drawing.Color.Blue)
         g.DrawString(Me.text1, f, B, 25, 5)
+        B.Dispose()
+        g.Dispose()
     End Sub
 
     Private Sub ico1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ico1.Click
@@ -244,8 +246,8 @@ Partial Public Class VB学习助手
     End Sub
 #Region "基础知识"
     Public Sub pda1()
-        WindowsXP.rs = New ADODB.Recordset
         If WindowsXP.rs.State = 1 Then WindowsXP.rs.Close()
+        WindowsXP.rs = New ADODB.Recordset
         WindowsXP.rs.Open("select * from 基础知识", CON1, 2, 4)
         ' An empty 基础知识 table makes MoveFirst raise an error.
         WindowsXP.rs.MoveFirst()
@@ -312,8 +314,8 @@ Partial Public Class VB学习助手
 
 #Region "函数大全"
     Public Sub pda4()
-        WindowsXP.rs = New ADODB.Recordset
         If WindowsXP.rs.State = 1 Then WindowsXP.rs.Close()
+        WindowsXP.rs = New ADODB.Recordset
         WindowsXP.rs.Open("select * from 函数大全", CON1, 2, 4)
         WindowsXP.rs.MoveFirst()
         ' Items are appended, and the list is not cleared here, so calling this again repeats
