@@ -1,5 +1,6 @@
 Imports System.ComponentModel
 
+<System.Drawing.ToolboxBitmap(GetType(WindowsXP_文本框), "xp.bmp")> _
 Public Class WindowsXP_文本框
 
     Public Sub New()
@@ -16,7 +17,6 @@ Public Class WindowsXP_文本框
     ''' </summary>
     Private bj As Boolean = True
 
-    <System.Drawing.ToolboxBitmap("C:\selvolix\成品\控件\NET\XP文本框1\XP文本框1\bin\xp.bmp")> _
     Public Class UserControl
         Public Sub New()
         End Sub
