@@ -67,10 +67,10 @@ Public Class WindowsXP_复选框
     End Sub
 
     ''' <summary>
-    ''' Branches on Me.Enabled, not ky, so 是否可用 does not change this choice.
+    ''' Branches on ky, so while 是否可用 is off the pressed image is the unavailable one.
     ''' </summary>
     Private Sub PictureBox1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseDown, PictureBox1.MouseDown, Label1.MouseDown
-        If Me.Enabled = True Then
+        If ky = True Then
             If zt = True Then
                 PictureBox1.Image = ImageList1.Images.Item(6)
             Else
@@ -166,9 +166,9 @@ Public Class WindowsXP_复选框
             Return zt
         End Get
         Set(ByVal Value As Boolean)
-            ' The value is stored even when disabled; only the image depends on Me.Enabled.
+            ' The value is stored even when unavailable; only the image depends on ky.
             zt = Value
-            If Me.Enabled = True Then
+            If ky = True Then
                 If zt = True Then
                     PictureBox1.Image = ImageList1.Images.Item(4)
                 Else
