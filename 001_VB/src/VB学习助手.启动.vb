@@ -100,7 +100,7 @@ Partial Public Class VB学习助手
     Dim zcxt As New 注册
     Public text1 As String = "VB学习助手"
     Private Declare Function GetVolumeInformation Lib "kernel32.dll" Alias "GetVolumeInformationA" (ByVal lpRootPathName As String, ByVal lpVolumeNameBuffer As String, ByVal nVolumeNameSize As Short, ByRef lpVolumeSerialNumber As Integer, ByRef lpMaximumComponentLength As Integer, ByRef lpFileSystemFlags As Integer, ByVal lpFileSystemNameBuffer As String, ByVal nFileSystemNameSize As Integer) As Integer
-    Public f As New Font("荣体", 8)
+    Public f As New Font("宋体", 8)
 
     <STAThread()> _
     Public Shared Sub Main()
