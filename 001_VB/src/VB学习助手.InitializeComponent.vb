@@ -19,7 +19,7 @@ Partial Public Class VB学习助手
         Me.上 = New System.Windows.Forms.PictureBox
         Me.topMenu = New System.Windows.Forms.ContextMenu
         Me.Menu还原 = New System.Windows.Forms.MenuItem
-        Me.MenuI最小化 = New System.Windows.Forms.MenuItem
+        Me.Menu最小化 = New System.Windows.Forms.MenuItem
         Me.Menu最大化 = New System.Windows.Forms.MenuItem
         Me.MenuItem6 = New System.Windows.Forms.MenuItem
         Me.MenuItem3 = New System.Windows.Forms.MenuItem
@@ -247,17 +247,17 @@ Partial Public Class VB学习助手
         '
         'topMenu
         '
-        Me.topMenu.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.Menu还原, Me.MenuI最小化, Me.Menu最大化, Me.MenuItem6, Me.MenuItem3, Me.MenuItem2, Me.Menu显示, Me.Menu隐藏, Me.MenuItem1, Me.Menu退出})
+        Me.topMenu.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.Menu还原, Me.Menu最小化, Me.Menu最大化, Me.MenuItem6, Me.MenuItem3, Me.MenuItem2, Me.Menu显示, Me.Menu隐藏, Me.MenuItem1, Me.Menu退出})
         '
         'Menu还原
         '
         Me.Menu还原.Index = 0
         Me.Menu还原.Text = "还原(&R)"
         '
-        'MenuI最小化
+        'Menu最小化
         '
-        Me.MenuI最小化.Index = 1
-        Me.MenuI最小化.Text = "最小化(&N)"
+        Me.Menu最小化.Index = 1
+        Me.Menu最小化.Text = "最小化(&N)"
         '
         'Menu最大化
         '

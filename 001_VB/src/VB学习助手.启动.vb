@@ -59,7 +59,7 @@ Partial Public Class VB学习助手
     Friend WithEvents top2 As System.Windows.Forms.PictureBox
     Friend WithEvents topMenu As System.Windows.Forms.ContextMenu
     Friend WithEvents Menu还原 As System.Windows.Forms.MenuItem
-    Friend WithEvents MenuI最小化 As System.Windows.Forms.MenuItem
+    Friend WithEvents Menu最小化 As System.Windows.Forms.MenuItem
     Friend WithEvents Menu最大化 As System.Windows.Forms.MenuItem
     Friend WithEvents MenuItem6 As System.Windows.Forms.MenuItem
     Friend WithEvents ColumnHeader5 As System.Windows.Forms.ColumnHeader

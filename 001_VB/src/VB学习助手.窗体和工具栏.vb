@@ -42,10 +42,10 @@ Partial Public Class VB学习助手
         End If
     End Sub
 
-    Private Sub PictureBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 关闭.Click
+    Private Sub 关闭_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 关闭.Click
         Me.Close()
     End Sub
-    Private Sub PictureBox3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 最小化.Click
+    Private Sub 最小化_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 最小化.Click
         ' Minimizing hides the window instead. Menu显示 is then the way back, so its enabled state
         ' is set before hiding.
         Menu隐藏.Enabled = False
@@ -123,7 +123,7 @@ Partial Public Class VB学习助手
         topMenu.Show(Me.ico1, MousePosition)
 
     End Sub
-    Private Sub Menu关闭_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Menu退出.Click
+    Private Sub Menu退出_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Menu退出.Click
         Me.Close()
 
     End Sub
@@ -132,7 +132,7 @@ Partial Public Class VB学习助手
         Menu最大化.Enabled = False
         Menu还原.Enabled = True
     End Sub
-    Private Sub MenuI最小化_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuI最小化.Click
+    Private Sub Menu最小化_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Menu最小化.Click
         Menu隐藏.Enabled = False
         Menu显示.Enabled = True
         Me.Hide()
