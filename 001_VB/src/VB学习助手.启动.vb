@@ -98,9 +98,9 @@ Partial Public Class VB学习助手
 #End Region
 
     Dim zcxt As New 注册
-    Public text1 As String = "VB学习助手"
+    Public 标题文字 As String = "VB学习助手"
     Private Declare Function GetVolumeInformation Lib "kernel32.dll" Alias "GetVolumeInformationA" (ByVal lpRootPathName As String, ByVal lpVolumeNameBuffer As String, ByVal nVolumeNameSize As Short, ByRef lpVolumeSerialNumber As Integer, ByRef lpMaximumComponentLength As Integer, ByRef lpFileSystemFlags As Integer, ByVal lpFileSystemNameBuffer As String, ByVal nFileSystemNameSize As Integer) As Integer
-    Public f As New Font("宋体", 8)
+    Public 标题字体 As New Font("宋体", 8)
 
     <STAThread()> _
     Public Shared Sub Main()
@@ -214,7 +214,7 @@ L0:     MsgBox("失败" & CStr(Err.Number))
         zcxt.ShowDialog()
     End Sub
 
-#Region "S"
+#Region "标题栏拖动"
 
     Private mouseOffset As Point
     Private isMouseDown As Boolean = False

@@ -108,13 +108,13 @@ Partial Public Class VB学习助手
     End Sub
     ''' <summary>
     ''' Drawing through CreateGraphics does not persist after a repaint, so the title is drawn again
-    ''' on every tick. f must be set before this timer runs, because DrawString rejects a Nothing
-    ''' font.
+    ''' on every tick. 标题字体 must be set before this timer runs, because DrawString rejects a
+    ''' Nothing font.
     ''' </summary>
     Private Sub 标题栏_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 标题栏.Tick
         Dim g As Graphics = 上.CreateGraphics
         Dim B As New Drawing.SolidBrush(Drawing.Color.Blue)
-        g.DrawString(Me.text1, f, B, 25, 5)
+        g.DrawString(Me.标题文字, 标题字体, B, 25, 5)
         B.Dispose()
         g.Dispose()
     End Sub
