@@ -192,32 +192,32 @@ Partial Public Class VB学习助手
 
             ' State 1 means the recordset is open, and it is closed before being replaced. The
             ' Open calls below use cursor type 2 (dynamic) and lock type 4 (batch optimistic) on
-            ' CON1.
+            ' con1.
             If WindowsXP.rs.State = 1 Then WindowsXP.rs.Close()
             WindowsXP.rs = New ADODB.Recordset
             Select Case e.Button.Text
 
                 Case "基础知识"
-                    WindowsXP.rs.Open("select * from 基础知识", CON1, 2, 4)
+                    WindowsXP.rs.Open("select * from 基础知识", con1, 2, 4)
                     ' Each section shows exactly one of Pd1 to Pd4.
                     Pd1.Visible = True
                     Pd2.Visible = False
                     Pd3.Visible = False
                     Pd4.Visible = False
                 Case "函数大全"
-                    WindowsXP.rs.Open("select * from 函数大全", CON1, 2, 4)
+                    WindowsXP.rs.Open("select * from 函数大全", con1, 2, 4)
                     Pd1.Visible = False
                     Pd2.Visible = False
                     Pd3.Visible = False
                     Pd4.Visible = True
                 Case "API 函数"
-                    WindowsXP.rs.Open("select * from WinAPI", CON1, 2, 4)
+                    WindowsXP.rs.Open("select * from WinAPI", con1, 2, 4)
                     Pd1.Visible = False
                     Pd2.Visible = True
                     Pd3.Visible = False
                     Pd4.Visible = False
                 Case "实例代码"
-                    WindowsXP.rs.Open("select * from 实例代码", CON1, 2, 4)
+                    WindowsXP.rs.Open("select * from 实例代码", con1, 2, 4)
                     ComboBox2.Visible = True
                     Pd1.Visible = False
                     Pd2.Visible = False
@@ -228,7 +228,7 @@ Partial Public Class VB学习助手
                     l3.Clear()
                     ComboBox2.Items.Clear()
                 Case "文章阅读"
-                    WindowsXP.rs.Open("select * from 文章阅读", CON1, 2, 4)
+                    WindowsXP.rs.Open("select * from 文章阅读", con1, 2, 4)
                     ComboBox2.Visible = False
                     Pd1.Visible = False
                     Pd2.Visible = False
@@ -248,7 +248,7 @@ Partial Public Class VB学习助手
     Public Sub pda1()
         If WindowsXP.rs.State = 1 Then WindowsXP.rs.Close()
         WindowsXP.rs = New ADODB.Recordset
-        WindowsXP.rs.Open("select * from 基础知识", CON1, 2, 4)
+        WindowsXP.rs.Open("select * from 基础知识", con1, 2, 4)
         ' An empty 基础知识 table makes MoveFirst raise an error.
         WindowsXP.rs.MoveFirst()
         Dim t As Integer = 0
@@ -316,7 +316,7 @@ Partial Public Class VB学习助手
     Public Sub pda4()
         If WindowsXP.rs.State = 1 Then WindowsXP.rs.Close()
         WindowsXP.rs = New ADODB.Recordset
-        WindowsXP.rs.Open("select * from 函数大全", CON1, 2, 4)
+        WindowsXP.rs.Open("select * from 函数大全", con1, 2, 4)
         WindowsXP.rs.MoveFirst()
         ' Items are appended, and the list is not cleared here, so calling this again repeats
         ' every entry.
