@@ -181,7 +181,7 @@ Partial Public Class VB学习助手
     Private Sub WindowsXP_文本框2_键盘按下(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles WindowsXP_文本框2.键盘按下
         Dim i As Integer
         On Error Resume Next
-        If e.KeyValue = 38 Then '上移
+        If e.KeyCode = Keys.Up Then '上移
             i = lv.SelectedItems(0).Index
             lv.Items(i - 1).Selected = True
             ' Scrolling to the last item first makes the next EnsureVisible bring the target in
@@ -191,7 +191,7 @@ Partial Public Class VB学习助手
             Exit Sub
         End If
 
-        If e.KeyValue = 40 Then '下移
+        If e.KeyCode = Keys.Down Then '下移
             i = lv.SelectedItems(0).Index
             lv.Items(i + 1).Selected = True
             lv.EnsureVisible(lv.Items.Count - 1) : lv.EnsureVisible(i + 1)

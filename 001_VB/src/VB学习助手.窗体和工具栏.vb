@@ -251,7 +251,6 @@ Partial Public Class VB学习助手
         WindowsXP.rs.Open("select * from 基础知识", con1, 2, 4)
         ' An empty 基础知识 table makes MoveFirst raise an error.
         WindowsXP.rs.MoveFirst()
-        Dim t As Integer = 0
         ' Setting Filter makes the first matching record current, so each category loop starts
         ' without a MoveFirst. Rows whose 类别 is not one of these six are never listed.
         WindowsXP.rs.Filter = "类别='VB编程基础'"

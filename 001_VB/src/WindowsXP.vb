@@ -40,13 +40,13 @@ Module WindowsXP
     End Sub
 
     Public Sub fo(ByVal f1 As Form, ByVal pr As PictureBox)
-        Dim r As Object, w As Integer, h As Integer, k(6) As Integer
+        Dim r As Integer, w As Integer, h As Integer
         w = f1.Width - 2
         h = f1.Height - 2
         ' The region uses the size at call time with 15-pixel corner curves, so call again after
         ' resizing.
         r = CreateRoundRectRgn(SystemInformation.FrameBorderSize.Width - 1, SystemInformation.CaptionHeight - SystemInformation.FrameBorderSize.Height + 7, w, h, 15, 15)
-        r = SetWindowRgn(f1.Handle.ToInt32(), CInt(r), True)
+        SetWindowRgn(f1.Handle.ToInt32(), r, True)
     End Sub
 
 End Module
