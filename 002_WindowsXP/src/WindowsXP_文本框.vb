@@ -386,7 +386,7 @@ Public Property 对齐方式() As S对齐方式
         End If
     End Sub
 
-    Private Sub XP文本框1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub WindowsXP_文本框_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' This matches the control's height to the text box's current height plus the 2-pixel
         ' border above and below. For example, 23 gives 27. Setting Height raises Resize, which
         ' then sizes TextBox1 to Height - 4.
@@ -398,7 +398,7 @@ Public Property 对齐方式() As S对齐方式
     ''' example, a 168x64 control gives a 164x60 box at (2,2). It sets the position the designer
     ''' gave, (4,4), to (2,2) on the first resize.
     ''' </summary>
-    Private Sub XP文本框1_Resize(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Resize
+    Private Sub WindowsXP_文本框_Resize(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Resize
         TextBox1.Top = 2
         TextBox1.Left = 2
         TextBox1.Width = MyBase.Width - 4
