@@ -43,7 +43,7 @@ Public Class AppTests
         Return all.ToArray()
     End Function
 
-    ' J1: the main window opens with every section loaded from mccj.mcj, status 完成, and the 注册
+    ' The main window opens with every section loaded from mccj.mcj, status 完成, and the 注册
     ' dialog opens while unregistered.
     <Fact>
     Public Sub StartLoadsEverySectionAndAsksForRegistration()
@@ -70,7 +70,7 @@ Public Class AppTests
         main.Close()
     End Sub
 
-    ' J2: selecting a title shows its 内容.
+    ' Selecting a title shows its 内容.
     <Fact>
     Public Sub BasicsShowTheSelectedTitle()
         Dim main = Started()
@@ -82,7 +82,7 @@ Public Class AppTests
         main.Close()
     End Sub
 
-    ' J3: clicking a function shows its 说明.
+    ' Clicking a function shows its 说明.
     <Fact>
     Public Sub FunctionListShowsTheClickedFunction()
         Dim main = Started()
@@ -94,7 +94,7 @@ Public Class AppTests
         main.Close()
     End Sub
 
-    ' J4: typing jumps to the first function at or after the text and shows it; Up/Down move the
+    ' Typing jumps to the first function at or after the text and shows it; Up/Down move the
     ' selection; a click shows a function.
     <Fact>
     Public Sub IndexJumpsMovesAndShows()
@@ -119,7 +119,7 @@ Public Class AppTests
         main.Close()
     End Sub
 
-    ' J5: field, 模糊查找, text, 查 list the matching functions; a click shows one.
+    ' 查 lists the functions that match the field, 模糊查找 and text; a click shows one.
     <Fact>
     Public Sub SearchListsMatchesAndShowsOne()
         Dim main = Started()
@@ -137,7 +137,7 @@ Public Class AppTests
         main.Close()
     End Sub
 
-    ' J6: the thirteen categories, each function under its own; selecting one shows it.
+    ' The thirteen categories, each function under its own; selecting one shows it.
     <Fact>
     Public Sub CatalogueListsCategoriesAndShowsAFunction()
         Dim main = Started()
@@ -155,7 +155,7 @@ Public Class AppTests
         main.Close()
     End Sub
 
-    ' J7: categories, numbered projects, the project's files, the chosen file's code.
+    ' Categories, numbered projects, the project's files, the chosen file's code.
     <Fact>
     Public Sub ExamplesShowAProjectsFiles()
         Dim main = Started()
@@ -175,7 +175,7 @@ Public Class AppTests
         main.Close()
     End Sub
 
-    ' J8: categories, numbered articles, the article's text.
+    ' Categories, numbered articles, the article's text.
     <Fact>
     Public Sub ArticlesShowTheChosenArticle()
         Dim main = Started()
@@ -188,7 +188,7 @@ Public Class AppTests
         main.Close()
     End Sub
 
-    ' J9: the About dialog opens from the toolbar and 确定 closes it.
+    ' The About dialog opens from the toolbar and 确定 closes it.
     <Fact>
     Public Sub AboutOpensAndOkCloses()
         Dim main = Started()
@@ -203,7 +203,7 @@ Public Class AppTests
         main.Close()
     End Sub
 
-    ' J10: 帮助 hands .\帮助.chm to the shell, which cannot open it here: the file is where the code
+    ' 帮助 hands .\帮助.chm to the shell, which cannot open it here: the file is where the code
     ' looks, and holds the start page and 注册.htm, the page 注册说明 opens.
     <Fact>
     Public Sub HelpFileIsWhereTheToolbarLooks()
@@ -214,7 +214,7 @@ Public Class AppTests
         Assert.Contains("/注册.htm", help)
     End Sub
 
-    ' J11: the 注册 dialog shows the machine code, refuses an empty user name and a wrong product
+    ' The 注册 dialog shows the machine code, refuses an empty user name and a wrong product
     ' serial and stores nothing; 关闭 closes only after the countdown.
     <Fact>
     Public Sub RegistrationRefusesAndCountsDown()
@@ -243,7 +243,7 @@ Public Class AppTests
         main.Close()
     End Sub
 
-    ' J12: maximize and restore, hide to the tray, hover images, close.
+    ' Maximize and restore, hide to the tray, hover images, close.
     <Fact>
     Public Sub WindowChromeMaximizesRestoresHidesAndCloses()
         Dim main = Started()
@@ -268,7 +268,7 @@ Public Class AppTests
         Assert.False(main.Visible Or main.Nt.Visible)
     End Sub
 
-    ' J13: the window menu: 最大化, 还原, 前置 on and off, 隐藏, 显示, 退出.
+    ' The window menu: 最大化, 还原, 前置 on and off, 隐藏, 显示, 退出.
     <Fact>
     Public Sub WindowMenuCommands()
         Dim main = Started()

@@ -2,7 +2,7 @@ Imports Windows_XP_文本框
 Imports Windows_XP_复选框_
 
 Public Class ControlTests
-    ' J15: rest, hover and focus colours; properties mapped onto the inner TextBox; events raised
+    ' Rest, hover and focus colours; properties mapped onto the inner TextBox; events raised
     ' with the control as sender.
     <Fact>
     Public Sub TextBoxColoursPropertiesAndEvents()
@@ -48,7 +48,7 @@ Public Class ControlTests
         form.Close()
     End Sub
 
-    ' J16: a click toggles 状态 and its image; 是否可用 off keeps the state; 大小, 文本, 字体, 对齐方式.
+    ' A click toggles 状态 and its image; 是否可用 off keeps the state; 大小, 文本, 字体, 对齐方式.
     <Fact>
     Public Sub CheckBoxTogglesAndKeepsStateWhenUnavailable()
         Dim box As New WindowsXP_复选框
